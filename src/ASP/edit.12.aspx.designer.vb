@@ -2,31 +2,18 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-    Protected WithEvents MobileAccessPinCodeLength As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents SaveButton As Global.System.Web.UI.WebControls.LinkButton
 
-    Protected WithEvents CancelButton As Global.System.Web.UI.WebControls.LinkButton
 
-    Protected WithEvents RequiredFieldValidator1 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
-    Protected WithEvents Password_RequiredFieldValidator As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
-    Protected WithEvents RegularExpressionValidator3 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
-    Protected WithEvents RegularExpressionValidator4 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
-    Protected WithEvents RegularExpressionValidator5 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
-    Protected WithEvents RegularExpressionValidator6 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
-    Protected WithEvents RequiredFieldValidator3 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
-    Protected WithEvents RequiredFieldValidator4 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
-    Protected WithEvents RequiredFieldValidator5 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
-    Protected WithEvents RequiredFieldValidator6 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenerateMobilePinButton() As Global.Telerik.Web.UI.RadButton

@@ -6,39 +6,22 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-    Protected WithEvents Label20 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Department As Global.System.Web.UI.WebControls.TextBox
 
-    Protected WithEvents Label21 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Office As Global.System.Web.UI.WebControls.TextBox
 
-    Protected WithEvents AD_UI1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Password As Global.System.Web.UI.WebControls.TextBox
 
-    Protected WithEvents Label17 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents ResetPasswordFirstLogon As Global.System.Web.UI.WebControls.RadioButtonList
 
-    Protected WithEvents Label2 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents CreatedLabel As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Label6 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents RoleImage As Global.System.Web.UI.WebControls.Image
 
-    Protected WithEvents RoleLabel As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Label8 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents StatusImage As Global.System.Web.UI.WebControls.Image
 
-    Protected WithEvents StatusLabel As Global.System.Web.UI.WebControls.Label
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel20() As Label

@@ -9,29 +9,17 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-    Protected WithEvents TOTPTimeStep As TextBox
 
-    Protected WithEvents TOTPClockDrift As TextBox
 
-    Protected WithEvents HOTPUserCounter As TextBox
 
-    Protected WithEvents HOTPOTPDigits As TextBox
 
-    Protected WithEvents Label19 As Label
 
-    Protected WithEvents OTPSecretKey As TextBox
 
-    Protected WithEvents OneTimePasswordSettings As HtmlGenericControl
 
-    Protected WithEvents RADIUSUserName As TextBox
 
-    Protected WithEvents RADIUSSettings As HtmlGenericControl
 
-    Protected WithEvents SecurIDUserID As TextBox
 
-    Protected WithEvents SecurIDSettings As HtmlGenericControl
 
-    Protected WithEvents AuthAnvilUsername As TextBox
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTOTPTimeStep() As TextBox

@@ -6,6 +6,7 @@ Namespace ASP
 <Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
+    Implements Global.System.Web.SessionState.IRequiresSessionState
 
     Private Shared __initialized As Boolean
     Private Shared __stringResource As Object
@@ -51,7 +52,7 @@ Partial Public Class admin_users_edit_aspx
         End If
     End Function
 
-    Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
         If __PageInspector_SetTraceDataMethod IsNot Nothing Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If
@@ -114,13 +115,13 @@ Partial Public Class admin_users_edit_aspx
 
     Private Sub __RenderRadCodeBlock1(ByVal __w As Global.System.Web.UI.HtmlTextWriter, ByVal parameterContainer As Global.System.Web.UI.Control)
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/users/edit.aspx", 695, 323, True})
-        Me.WriteUTF8ResourceString(__w, 0, 323, True)
+        Me.WriteUTF8ResourceString(__w, 0, 363, True)
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/users/edit.aspx", 1018, 34, False})
         __w.Write(AuthenticationOption.ClientID)
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/users/edit.aspx", 1052, 599, True})
-        Me.WriteUTF8ResourceString(__w, 323, 599, True)
+        Me.WriteUTF8ResourceString(__w, 363, 745, True)
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
     End Sub
 

@@ -1,0 +1,1 @@
+<html><body><p>The record you asked for was not found.</p></body></html>
