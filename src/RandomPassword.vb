@@ -4,10 +4,10 @@ Namespace Passwordstate
 
     Public Class RandomPassword
 
-        Private Const LowerCaseLetters As String = "abcdefghijklmnopqrstuvwxyz"
-        Private Const UpperCaseLetters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        Private Const Digits As String = "0123456789"
-        Private Const SpecialCharacters As String = "!@#$%^&*()-_=+[]{};:,.?"
+        Private Const LowerCaseSet As String = "abcdefghijklmnopqrstuvwxyz"
+        Private Const UpperCaseSet As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        Private Const DigitSet As String = "0123456789"
+        Private Const SpecialSet As String = "!@#$%^&*()-_=+[]{};:,.?"
 
         ''' <summary>
         ''' A random string from a cryptographic generator, its length from minLength to maxLength, drawn from the chosen
@@ -18,8 +18,8 @@ Namespace Passwordstate
                                         setting9 As Boolean, setting10 As Boolean, setting11 As String, setting12 As Boolean, setting13 As String,
                                         setting14 As Integer, setting15 As Integer, setting16 As String, setting17 As String, setting18 As Integer,
                                         excludedCharacters As String, setting20 As Boolean, setting21 As String) As String
-            Dim characters As String = If(lowerCase, LowerCaseLetters, "") & If(upperCase, UpperCaseLetters, "") &
-                                       If(numbers, Digits, "") & If(specialCharacters, SpecialCharacters, "")
+            Dim characters As String = If(lowerCase, LowerCaseSet, "") & If(upperCase, UpperCaseSet, "") &
+                                       If(numbers, DigitSet, "") & If(specialCharacters, SpecialSet, "")
             characters = New String(characters.Where(Function(c) Not excludedCharacters.Contains(c)).ToArray())
 
             Using generator = RandomNumberGenerator.Create()

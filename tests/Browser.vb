@@ -72,7 +72,7 @@ Public Class Browser
 
     ''' <summary>The opening tag of the element with this id.</summary>
     Public Function Tag(id As String) As String
-        Return Regex.Match(Html, "<[a-z]+ [^>]*id=""" & id & """[^>]*>").Value
+        Return Regex.Match(Html, "<[a-z]+ (?:[^>""]|""[^""]*"")*id=""" & id & """(?:[^>""]|""[^""]*"")*>").Value
     End Function
 
     ''' <summary>The text of the element with this id, up to its first child tag.</summary>
@@ -81,7 +81,7 @@ Public Class Browser
     End Function
 
     Public Function IsDisabled(id As String) As Boolean
-        Return Tag(id).Contains("disabled=")
+        Return Tag(id).Contains("disabled=") OrElse Tag(id).Contains("aspNetDisabled")
     End Function
 
     ''' <summary>The options of a list, as value=text.</summary>

@@ -1,1 +1,5 @@
-<html><body><p>The record you asked for was not found.</p></body></html>
+<html>
+<body>
+<p>The record you asked for was not found.</p>
+</body>
+</html>

@@ -53,7 +53,6 @@ Namespace Telerik.Web.UI
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "submit")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Value, Text)
-            If Not IsEnabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
             MyBase.AddAttributesToRender(writer)
         End Sub
 

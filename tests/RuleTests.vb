@@ -1,0 +1,150 @@
+Imports Passwordstate
+Imports Passwordstate.TwoFactor
+Imports Xunit
+
+''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
+<Collection("site")>
+Public Class RuleTests
+
+    Private ReadOnly site As Site
+    Private ReadOnly browser As Browser
+
+    Public Sub New(site As Site)
+        Me.site = site
+        site.Reset()
+        browser = New Browser(site)
+    End Sub
+
+    <Fact>
+    Public Sub HexOtpSecretIsRefusedWithAnAlertAndNothingSaved()
+        site.AddUser("TEST\hex")
+        browser.Open("TEST\hex")
+        browser.Post("SaveButton", "OTPSecretKey", "ABCDEF0123", "Department", "Refused")
+        Assert.EndsWith("/admin/users/edit.aspx", browser.Url.AbsolutePath)
+        Assert.Contains("specified in hexidecimal notation", browser.Messages())
+        Assert.Equal("", site.Scalar("SELECT Department FROM Users WHERE UserID = 'TEST\hex'"))
+    End Sub
+
+    <Fact>
+    Public Sub ScramblePadOptionNeedsAPinOfTheMinimumLengthExceptUnderFormsSignIn()
+        site.AddUser("TEST\short")
+        site.Execute("UPDATE Users SET ScramblePadPin = '12' WHERE UserID = 'TEST\short'")
+        browser.Open("TEST\short")
+        browser.Post("SaveButton", "AuthenticationOption", "4")
+        Assert.Contains("required length", browser.Messages())
+        Assert.Equal("-1", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'TEST\short'"))
+
+        site.Execute("UPDATE SystemSettings SET FormsBasedAuthentication = 'True'")
+        Dim forms As New Browser(site)
+        forms.Open("TEST\short")
+        forms.Post("SaveButton", "AuthenticationOption", "7")
+        Assert.Equal("7", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'TEST\short'"))
+    End Sub
+
+    <Fact>
+    Public Sub EmailWithTheTemplateDisabledSaysSoAndQueuesNothing()
+        site.Execute("UPDATE EmailTemplates SET Enabled = 'False'")
+        site.AddUser("TEST\template")
+        site.Execute("UPDATE Users SET ScramblePadPin = '1234' WHERE UserID = 'TEST\template'")
+        browser.Open("TEST\template")
+        browser.Click("EmailScramblePadPinButton")
+        Assert.Equal("Email Template is disabled - email cannot be sent.", browser.Messages())
+        Assert.Equal(0L, site.Scalar("SELECT COUNT(*) FROM EmailQueue"))
+    End Sub
+
+    <Fact>
+    Public Sub NoMailServerDisablesTheEmailButtons()
+        site.Execute("UPDATE SystemSettings SET MailServer = ''")
+        site.AddUser("TEST\nomail")
+        site.Execute("UPDATE Users SET ScramblePadPin = '1234', MobileAccessPin = '5678' WHERE UserID = 'TEST\nomail'")
+        browser.Open("TEST\nomail")
+        Assert.True(browser.IsDisabled("EmailScramblePadPinButton"))
+        Assert.True(browser.IsDisabled("EmailMobilePinButton"))
+        Assert.True(browser.IsDisabled("EmailSeparatePasswordButton"))
+        Assert.Contains("No email server details", browser.Tag("EmailScramblePadPinButton"))
+    End Sub
+
+    <Fact>
+    Public Sub PassiveNodeDisablesSave()
+        site.Execute("UPDATE SystemSettings SET PassiveNode = 'True'")
+        site.AddUser("TEST\passive")
+        browser.Open("TEST\passive")
+        Assert.True(browser.IsDisabled("SaveButton"))
+        Assert.DoesNotContain("href=", browser.Tag("SaveButton"))
+        Assert.Equal("", browser.Tag("GeneratePinButton"))
+    End Sub
+
+    <Fact>
+    Public Sub AccountPolicyLocksItsSettingsAndShowsItsAlerts()
+        site.AddUser("TEST\policy")
+        site.Execute("INSERT INTO UserAccountPolicies (UserID, PasswordVisibility, AuthenticationOption, MobileMaxRecords) VALUES ('TEST\policy', 'True', '5', '15')")
+        browser.Open("TEST\policy")
+        Assert.True(browser.IsDisabled("PasswordVisibilityRadio_0"))
+        Assert.Contains("checked=", browser.Tag("PasswordVisibilityRadio_0"))
+        Assert.True(browser.IsDisabled("AuthenticationOption"))
+        Assert.Contains("value=""5"" selected=", browser.Html)
+        Assert.Contains("value=""15""", browser.Tag("MobileMaxRecords"))
+        Assert.True(browser.IsDisabled("MobileMaxRecords"))
+        Assert.NotEqual("", browser.Tag("PasswordVisibilityAlert"))
+        Assert.NotEqual("", browser.Tag("UserAccountPolicyLabel"))
+        Assert.Equal("", browser.Tag("LocaleAlert"))
+    End Sub
+
+    <Fact>
+    Public Sub MobileAccessOffDisablesTheMobileTab()
+        site.Execute("UPDATE SystemSettings SET MobileAccessEnabled = 'False'")
+        site.AddUser("TEST\nomobile")
+        browser.Open("TEST\nomobile")
+        Assert.NotEqual("", browser.Tag("MobileAccessDisabledDIV"))
+        Assert.Equal("", browser.Tag("MobileAccessEnabledDIV"))
+        Assert.True(browser.IsDisabled("GenerateMobilePinButton"))
+    End Sub
+
+    <Fact>
+    Public Sub AccountOutsideTheDirectorySavesItsPasswordAndHasNoDirectoryOptions()
+        site.AddUser("localonly")
+        browser.Open("localonly")
+        Assert.Contains("value=""0"" disabled=", browser.Html)
+        browser.Post("SaveButton", "Password", "l0cal-Pass", "AuthenticationOption", "1")
+        Assert.Equal("l0cal-Pass", site.Scalar("SELECT Password FROM Users WHERE UserID = 'localonly'"))
+        Assert.Equal("1", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'localonly'"))
+    End Sub
+
+    <Fact>
+    Public Sub AnAdministratorWithoutTheRoleAndAnUnknownAccountAreSentToTheErrorPages()
+        site.AddUser("TEST\role")
+        site.Execute("DELETE FROM SecurityAdministrators WHERE UserID = 'LOCAL\administrator'")
+        browser.Open("TEST\role")
+        Assert.Equal("/error/nonsecurityadmin.aspx", browser.Url.AbsolutePath)
+
+        site.Reset()
+        Dim other As New Browser(site)
+        other.Open("TEST\nobody")
+        Assert.Equal("/error/recordnotfound.aspx", other.Url.AbsolutePath)
+    End Sub
+
+    <Fact>
+    Public Sub RandomPasswordHonoursLengthCharacterSetsAndExcludedCharacters()
+        Dim passwords = Enumerable.Range(0, 200).Select(Function(i) RandomPassword.Generate(True, False, 8, 12, True, True, True, True, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, "")).ToList()
+        Assert.All(passwords, Sub(p) Assert.InRange(p.Length, 8, 12))
+        Dim characters = String.Concat(passwords)
+        Assert.Contains(characters, AddressOf Char.IsLower)
+        Assert.Contains(characters, AddressOf Char.IsUpper)
+        Assert.Contains(characters, AddressOf Char.IsDigit)
+        Assert.Contains(characters, Function(c) Not Char.IsLetterOrDigit(c))
+        Assert.Equal({8, 12}, {passwords.Min(Function(p) p.Length), passwords.Max(Function(p) p.Length)})
+
+        Dim secret = RandomPassword.Generate(True, False, 16, 16, False, True, True, False, False, False, "", False, "", 1, 8, "P", "D", 0, "0189", False, "")
+        Assert.Matches("^[A-Z2-7]{16}$", secret)
+        Assert.Matches("^[0-9]{6}$", RandomPassword.Generate(True, False, 6, 6, False, False, True, False, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, ""))
+    End Sub
+
+    <Fact>
+    Public Sub Base32EncodesKnownBytesAsRfc4648()
+        Dim encode = Function(value As String) Transcoder.Base32Encode(System.Text.Encoding.ASCII.GetBytes(value))
+        Assert.Equal("", encode(""))
+        Assert.Equal("MY======", encode("f"))
+        Assert.Equal("MZXW6YTBOI======", encode("foobar"))
+        Assert.Equal("JBSWY3DPEHPK3PXP", Transcoder.Base32Encode({&H48, &H65, &H6C, &H6C, &H6F, &H21, &HDE, &HAD, &HBE, &HEF}))
+    End Sub
+End Class
