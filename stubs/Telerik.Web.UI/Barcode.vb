@@ -13,8 +13,6 @@ Namespace Telerik.Web.UI.Barcode.Modes
     End Enum
 
     Public Enum CodeMode
-        Numeric
-        Alphanumeric
         [Byte]
     End Enum
 
@@ -39,7 +37,6 @@ Namespace Telerik.Web.UI
 
     Public Enum BarcodeOutputType
         SVG_VML
-        EmbeddedPNG
     End Enum
 
     Public Class RadBarcode

@@ -8,13 +8,11 @@ Namespace Telerik.Web.UI
     Public Enum RadComboBoxFilter
         None
         Contains
-        StartsWith
     End Enum
 
     Public Enum RadComboBoxSort
         None
         Ascending
-        Descending
     End Enum
 
     Public Class ControlItem
@@ -34,7 +32,7 @@ Namespace Telerik.Web.UI
         Public Sub New()
         End Sub
 
-        Public Sub New(text As String, value As String)
+        Friend Sub New(text As String, value As String)
             Me.Text = text
             Me.Value = value
         End Sub
@@ -61,7 +59,6 @@ Namespace Telerik.Web.UI
             If _owner.Sort = RadComboBoxSort.None Then Return
             Dim sorted As New List(Of RadComboBoxItem)(Me)
             sorted.Sort(Function(a, b) String.Compare(a.Text, b.Text, StringComparison.CurrentCulture))
-            If _owner.Sort = RadComboBoxSort.Descending Then sorted.Reverse()
             Clear()
             For Each entry In sorted
                 Add(entry)
@@ -72,25 +69,13 @@ Namespace Telerik.Web.UI
             Return Me.FirstOrDefault(Function(i) i.Text = text)
         End Function
 
-        Public Function FindItemByValue(value As String) As RadComboBoxItem
+        Friend Function FindItemByValue(value As String) As RadComboBoxItem
             Return Me.FirstOrDefault(Function(i) Not i.IsSeparator AndAlso i.Value = value)
         End Function
     End Class
 
     Public Class RadComboBoxSelectedIndexChangedEventArgs
         Inherits EventArgs
-
-        Public ReadOnly Property Text As String
-        Public ReadOnly Property Value As String
-        Public ReadOnly Property OldText As String
-        Public ReadOnly Property OldValue As String
-
-        Public Sub New(text As String, value As String, oldText As String, oldValue As String)
-            Me.Text = text
-            Me.Value = value
-            Me.OldText = oldText
-            Me.OldValue = oldValue
-        End Sub
     End Class
 
     Public Class RadComboBox
@@ -120,7 +105,7 @@ Namespace Telerik.Web.UI
             Items.Sort()
         End Sub
 
-        Public ReadOnly Property SelectedItem As RadComboBoxItem
+        Private ReadOnly Property SelectedItem As RadComboBoxItem
             Get
                 Dim chosen = Items.FirstOrDefault(Function(i) i.Selected AndAlso Not i.IsSeparator)
                 Return If(chosen, Items.FirstOrDefault(Function(i) Not i.IsSeparator AndAlso i.Visible))
@@ -141,21 +126,10 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
-        Public Property Text As String
-            Get
-                Dim item = SelectedItem
-                Return If(item Is Nothing, "", item.Text)
-            End Get
-            Set(value As String)
-                Dim item = Items.FindItemByText(value)
-                If item IsNot Nothing Then SelectedValue = item.Value
-            End Set
-        End Property
-
         Protected Overrides Function SaveViewState() As Object
             Dim state As New List(Of Object())
             For Each item In Items
-                state.Add(New Object() {item.Text, item.Value, item.Enabled, item.Visible, item.ToolTip, item.IsSeparator, item.Selected, item.StyleText(), item.ImageUrl})
+                state.Add(New Object() {item.Text, item.Value, item.Enabled, item.Visible, item.ToolTip, item.IsSeparator, item.Selected, item.StyleText()})
             Next
             Return New Pair(MyBase.SaveViewState(), state.ToArray())
         End Function
@@ -167,7 +141,7 @@ Namespace Telerik.Web.UI
             For Each values As Object() In DirectCast(pair.Second, Object())
                 Dim item As New RadComboBoxItem(CStr(values(0)), CStr(values(1))) With {
                     .Enabled = CBool(values(2)), .Visible = CBool(values(3)), .ToolTip = CStr(values(4)),
-                    .IsSeparator = CBool(values(5)), .Selected = CBool(values(6)), .ImageUrl = CStr(values(8))}
+                    .IsSeparator = CBool(values(5)), .Selected = CBool(values(6))}
                 If CStr(values(7)) <> "" Then item.Attributes("style") = CStr(values(7))
                 Items.Add(item)
             Next
@@ -175,17 +149,14 @@ Namespace Telerik.Web.UI
 
         Public Function LoadPostData(postDataKey As String, postCollection As Specialized.NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Dim posted = Items.FindItemByValue(postCollection(postDataKey))
-            Dim old = SelectedItem
-            If posted Is Nothing OrElse posted Is old Then Return False
+            If posted Is Nothing OrElse posted Is SelectedItem Then Return False
             SelectedValue = posted.Value
-            ViewState("OldItem") = New Pair(If(old Is Nothing, "", old.Text), If(old Is Nothing, "", old.Value))
             Return True
         End Function
 
         Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
             If AutoPostBack AndAlso CausesValidation Then Page.Validate()
-            Dim old = DirectCast(ViewState("OldItem"), Pair)
-            RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs(Text, SelectedValue, CStr(old.First), CStr(old.Second)))
+            RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs())
         End Sub
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)

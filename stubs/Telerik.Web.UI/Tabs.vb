@@ -6,9 +6,6 @@ Namespace Telerik.Web.UI
 
     Public Enum TabStripOrientation
         HorizontalTop
-        HorizontalBottom
-        VerticalLeft
-        VerticalRight
     End Enum
 
     Public Class RadTab
@@ -96,7 +93,7 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
-        Public ReadOnly Property PageViews As List(Of RadPageView)
+        Friend ReadOnly Property PageViews As List(Of RadPageView)
             Get
                 Return Controls.OfType(Of RadPageView)().ToList()
             End Get
