@@ -23,7 +23,7 @@ Namespace Passwordstate
                 session(name) = settings(name).ToString()
             Next
 
-            Dim template = Database.Query("SELECT Enabled FROM EmailTemplates WHERE TemplateName = 'Authentication Credentials'")
+            Dim template = Database.Query("SELECT Enabled FROM EmailTemplates WHERE TemplateName = @p0", "Authentication Credentials")
             session("Authentication Credentials") = template.Rows.Count > 0 AndAlso template.Rows(0)("Enabled").ToString() = "True"
         End Sub
 

@@ -18,11 +18,11 @@ Public Class JobTests
 
     <Fact>
     Public Sub OpenFillsEveryTabAndTheLists()
-        site.Execute("INSERT OR REPLACE INTO SiteLocations (SiteID, SiteLocation) VALUES (5, 'Head Office');" &
-                     "INSERT OR REPLACE INTO PasswordListTemplates (PasswordListTemplateID, PasswordList, Description) VALUES (3, 'Servers', 'Server lists')")
+        site.Execute("INSERT OR REPLACE INTO SiteLocations (SiteID, SiteLocation) VALUES (@p0, @p1)", 5, "Head Office")
+        site.Execute("INSERT OR REPLACE INTO PasswordListTemplates (PasswordListTemplateID, PasswordList, Description) VALUES (@p0, @p1, @p2)", 3, "Servers", "Server lists")
         site.AddUser("TEST\open")
-        site.Execute("UPDATE Users SET Department = 'Finance', SiteID = 5, Enabled = 'False', DefaultPasswordListTemplate = '3', CultureInfo = 'en-GB'," &
-                     "PasswordVisibility = 'True', SortPasswordListGrids = 'URL', MobileMaxRecords = '50', RADIUSUserName = 'jdoe-radius' WHERE UserID = 'TEST\open'")
+        site.SetColumns("TEST\open", "Department", "Finance", "SiteID", 5, "Enabled", "False", "DefaultPasswordListTemplate", "3", "CultureInfo", "en-GB",
+                        "PasswordVisibility", "True", "SortPasswordListGrids", "URL", "MobileMaxRecords", "50", "RADIUSUserName", "jdoe-radius")
 
         browser.Open("TEST\open")
 
@@ -48,19 +48,19 @@ Public Class JobTests
         browser.Open("TEST\save")
         browser.Post("SaveButton", "Department", "Sales", "AuthenticationOption", "5", "MobileHomePage", "P")
         Assert.EndsWith("/admin/users/default.aspx", browser.Url.AbsolutePath)
-        Assert.Equal("Sales", site.Scalar("SELECT Department FROM Users WHERE UserID = 'TEST\save'"))
-        Assert.Equal("5", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'TEST\save'"))
-        Assert.Equal("P", site.Scalar("SELECT MobileHomePage FROM Users WHERE UserID = 'TEST\save'"))
+        Assert.Equal("Sales", site.UserColumn("TEST\save", "Department"))
+        Assert.Equal("5", site.UserColumn("TEST\save", "AuthenticationOption"))
+        Assert.Equal("P", site.UserColumn("TEST\save", "MobileHomePage"))
 
-        site.Execute("UPDATE SystemSettings SET FormsBasedAuthentication = 'True'")
+        site.SetColumns(Nothing, "FormsBasedAuthentication", "True")
         Dim forms As New Browser(site)
         forms.Open("TEST\save")
         Assert.Equal("Only Forms Based Authentication", forms.Options("AuthenticationOption").First(Function(o) o.StartsWith("0=")).Substring(2))
         forms.Post("SaveButton", "Password", "n3w-Passw0rd", "ResetPasswordFirstLogon", "True", "Office", "Leeds")
         Assert.EndsWith("/admin/users/default.aspx", forms.Url.AbsolutePath)
-        Assert.Equal("n3w-Passw0rd", site.Scalar("SELECT Password FROM Users WHERE UserID = 'TEST\save'"))
-        Assert.Equal("True", site.Scalar("SELECT ResetPasswordFirstLogon FROM Users WHERE UserID = 'TEST\save'"))
-        Assert.Equal("Leeds", site.Scalar("SELECT Office FROM Users WHERE UserID = 'TEST\save'"))
+        Assert.Equal("n3w-Passw0rd", site.UserColumn("TEST\save", "Password"))
+        Assert.Equal("True", site.UserColumn("TEST\save", "ResetPasswordFirstLogon"))
+        Assert.Equal("Leeds", site.UserColumn("TEST\save", "Office"))
     End Sub
 
     <Fact>
@@ -69,7 +69,7 @@ Public Class JobTests
         browser.Open("TEST\cancel")
         browser.Post("CancelButton", "Department", "Changed")
         Assert.EndsWith("/admin/users/default.aspx", browser.Url.AbsolutePath)
-        Assert.Equal("", site.Scalar("SELECT Department FROM Users WHERE UserID = 'TEST\cancel'"))
+        Assert.Equal("", site.UserColumn("TEST\cancel", "Department"))
     End Sub
 
     <Fact>
@@ -77,15 +77,15 @@ Public Class JobTests
         site.AddUser("TEST\scramble")
         browser.Open("TEST\scramble")
         browser.Click("GeneratePinButton")
-        Dim pin = CStr(site.Scalar("SELECT ScramblePadPin FROM Users WHERE UserID = 'TEST\scramble'"))
+        Dim pin = CStr(site.UserColumn("TEST\scramble", "ScramblePadPin"))
         Assert.Matches("^[0-9]{4}$", pin)
         Assert.Equal("ScramblePad Pin Number Generated and Saved.", browser.Messages())
 
         browser.Click("EmailScramblePadPinButton")
-        Assert.Contains("ScramblePad Pin Number:</strong> " & pin, CStr(site.Scalar("SELECT Body FROM EmailQueue WHERE EmailAddress = 'jane@example.test'")))
+        Assert.Contains("ScramblePad Pin Number:</strong> " & pin, CStr(site.Scalar("SELECT Body FROM EmailQueue WHERE EmailAddress = @p0", "jane@example.test")))
 
         browser.Click("ClearPinButton")
-        Assert.Equal("", site.Scalar("SELECT ScramblePadPin FROM Users WHERE UserID = 'TEST\scramble'"))
+        Assert.Equal("", site.UserColumn("TEST\scramble", "ScramblePadPin"))
     End Sub
 
     <Fact>
@@ -93,7 +93,7 @@ Public Class JobTests
         site.AddUser("TEST\separate")
         browser.Open("TEST\separate")
         browser.Post("", "GenerateSeparatePasswordButton.x", "3", "GenerateSeparatePasswordButton.y", "3")
-        Dim password = CStr(site.Scalar("SELECT SeparatePassword FROM Users WHERE UserID = 'TEST\separate'"))
+        Dim password = CStr(site.UserColumn("TEST\separate", "SeparatePassword"))
         Assert.InRange(password.Length, 8, 12)
 
         browser.Post("", "EmailSeparatePasswordButton.x", "3", "EmailSeparatePasswordButton.y", "3")
@@ -112,7 +112,7 @@ Public Class JobTests
         Assert.Contains("Secret Key:</strong> " & secret, body)
         Assert.Contains("/help/viewgooglebarcode.aspx?secret=" & secret & "&UserID=TEST\google", body)
         browser.Post("SaveButton")
-        Assert.Equal(secret, Transcoder.Base32Encode(CType(site.Scalar("SELECT GoogleTFSecretKey FROM Users WHERE UserID = 'TEST\google'"), Byte())))
+        Assert.Equal(secret, Transcoder.Base32Encode(CType(site.UserColumn("TEST\google", "GoogleTFSecretKey"), Byte())))
 
         Dim reopened As New Browser(site)
         reopened.Open("TEST\google")
@@ -120,7 +120,7 @@ Public Class JobTests
         Assert.True(reopened.IsDisabled("GenerateGoogleKeyButton"))
         reopened.Click("ClearGoogleKeyButton")
         reopened.Post("SaveButton")
-        Assert.IsType(Of DBNull)(site.Scalar("SELECT GoogleTFSecretKey FROM Users WHERE UserID = 'TEST\google'"))
+        Assert.IsType(Of DBNull)(site.UserColumn("TEST\google", "GoogleTFSecretKey"))
     End Sub
 
     <Fact>
@@ -128,14 +128,14 @@ Public Class JobTests
         site.AddUser("TEST\mobile")
         browser.Open("TEST\mobile")
         browser.Click("GenerateMobilePinButton")
-        Dim pin = CStr(site.Scalar("SELECT MobileAccessPin FROM Users WHERE UserID = 'TEST\mobile'"))
+        Dim pin = CStr(site.UserColumn("TEST\mobile", "MobileAccessPin"))
         Assert.Matches("^[0-9]{4}$", pin)
 
         browser.Click("EmailMobilePinButton")
         Assert.Contains("Mobile Pin Number:</strong> " & pin, CStr(site.Scalar("SELECT Body FROM EmailQueue")))
 
         browser.Click("ClearMobilePinButton")
-        Assert.Equal("", site.Scalar("SELECT MobileAccessPin FROM Users WHERE UserID = 'TEST\mobile'"))
+        Assert.Equal("", site.UserColumn("TEST\mobile", "MobileAccessPin"))
     End Sub
 
     <Fact>
@@ -172,14 +172,14 @@ Public Class JobTests
         browser.Post("BaseColorPalette", "BaseColorPalette", "Urban")
         Assert.Matches("name=""BasePalettePreview""[^>]*/> Urban", browser.Html)
         browser.Post("SaveButton", "BasePalettePreview", "#112233", "BackgroundPalettePreview", "#445566")
-        Assert.Equal("#112233", site.Scalar("SELECT BaseColor FROM Users WHERE UserID = 'TEST\colour'"))
-        Assert.Equal("#445566", site.Scalar("SELECT BackgroundColor FROM Users WHERE UserID = 'TEST\colour'"))
+        Assert.Equal("#112233", site.UserColumn("TEST\colour", "BaseColor"))
+        Assert.Equal("#445566", site.UserColumn("TEST\colour", "BackgroundColor"))
 
         Dim again As New Browser(site)
         again.Open("TEST\colour")
         Assert.Equal("MyOwn", again.Fields()("ChooseColorTheme"))
         again.Post("ChooseColorTheme", "ChooseColorTheme", "SystemWide")
         again.Post("SaveButton")
-        Assert.Equal("", site.Scalar("SELECT BaseColor FROM Users WHERE UserID = 'TEST\colour'"))
+        Assert.Equal("", site.UserColumn("TEST\colour", "BaseColor"))
     End Sub
 End Class

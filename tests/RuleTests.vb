@@ -22,30 +22,30 @@ Public Class RuleTests
         browser.Post("SaveButton", "OTPSecretKey", "ABCDEF0123", "Department", "Refused")
         Assert.EndsWith("/admin/users/edit.aspx", browser.Url.AbsolutePath)
         Assert.Contains("specified in hexidecimal notation", browser.Messages())
-        Assert.Equal("", site.Scalar("SELECT Department FROM Users WHERE UserID = 'TEST\hex'"))
+        Assert.Equal("", site.UserColumn("TEST\hex", "Department"))
     End Sub
 
     <Fact>
     Public Sub ScramblePadOptionNeedsAPinOfTheMinimumLengthExceptUnderFormsSignIn()
         site.AddUser("TEST\short")
-        site.Execute("UPDATE Users SET ScramblePadPin = '12' WHERE UserID = 'TEST\short'")
+        site.SetColumns("TEST\short", "ScramblePadPin", "12")
         browser.Open("TEST\short")
         browser.Post("SaveButton", "AuthenticationOption", "4")
         Assert.Contains("required length", browser.Messages())
-        Assert.Equal("-1", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'TEST\short'"))
+        Assert.Equal("-1", site.UserColumn("TEST\short", "AuthenticationOption"))
 
-        site.Execute("UPDATE SystemSettings SET FormsBasedAuthentication = 'True'")
+        site.SetColumns(Nothing, "FormsBasedAuthentication", "True")
         Dim forms As New Browser(site)
         forms.Open("TEST\short")
         forms.Post("SaveButton", "AuthenticationOption", "7")
-        Assert.Equal("7", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'TEST\short'"))
+        Assert.Equal("7", site.UserColumn("TEST\short", "AuthenticationOption"))
     End Sub
 
     <Fact>
     Public Sub EmailWithTheTemplateDisabledSaysSoAndQueuesNothing()
-        site.Execute("UPDATE EmailTemplates SET Enabled = 'False'")
+        site.Execute("UPDATE EmailTemplates SET Enabled = @p0", "False")
         site.AddUser("TEST\template")
-        site.Execute("UPDATE Users SET ScramblePadPin = '1234' WHERE UserID = 'TEST\template'")
+        site.SetColumns("TEST\template", "ScramblePadPin", "1234")
         browser.Open("TEST\template")
         browser.Click("EmailScramblePadPinButton")
         Assert.Equal("Email Template is disabled - email cannot be sent.", browser.Messages())
@@ -54,9 +54,9 @@ Public Class RuleTests
 
     <Fact>
     Public Sub NoMailServerDisablesTheEmailButtons()
-        site.Execute("UPDATE SystemSettings SET MailServer = ''")
+        site.SetColumns(Nothing, "MailServer", "")
         site.AddUser("TEST\nomail")
-        site.Execute("UPDATE Users SET ScramblePadPin = '1234', MobileAccessPin = '5678' WHERE UserID = 'TEST\nomail'")
+        site.SetColumns("TEST\nomail", "ScramblePadPin", "1234", "MobileAccessPin", "5678")
         browser.Open("TEST\nomail")
         Assert.True(browser.IsDisabled("EmailScramblePadPinButton"))
         Assert.True(browser.IsDisabled("EmailMobilePinButton"))
@@ -66,7 +66,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub PassiveNodeDisablesSave()
-        site.Execute("UPDATE SystemSettings SET PassiveNode = 'True'")
+        site.SetColumns(Nothing, "PassiveNode", "True")
         site.AddUser("TEST\passive")
         browser.Open("TEST\passive")
         Assert.True(browser.IsDisabled("SaveButton"))
@@ -77,7 +77,7 @@ Public Class RuleTests
     <Fact>
     Public Sub AccountPolicyLocksItsSettingsAndShowsItsAlerts()
         site.AddUser("TEST\policy")
-        site.Execute("INSERT INTO UserAccountPolicies (UserID, PasswordVisibility, AuthenticationOption, MobileMaxRecords) VALUES ('TEST\policy', 'True', '5', '15')")
+        site.Execute("INSERT INTO UserAccountPolicies (UserID, PasswordVisibility, AuthenticationOption, MobileMaxRecords) VALUES (@p0, @p1, @p2, @p3)", "TEST\policy", "True", "5", "15")
         browser.Open("TEST\policy")
         Assert.True(browser.IsDisabled("PasswordVisibilityRadio_0"))
         Assert.Contains("checked=", browser.Tag("PasswordVisibilityRadio_0"))
@@ -92,7 +92,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub MobileAccessOffDisablesTheMobileTab()
-        site.Execute("UPDATE SystemSettings SET MobileAccessEnabled = 'False'")
+        site.SetColumns(Nothing, "MobileAccessEnabled", "False")
         site.AddUser("TEST\nomobile")
         browser.Open("TEST\nomobile")
         Assert.NotEqual("", browser.Tag("MobileAccessDisabledDIV"))
@@ -106,14 +106,14 @@ Public Class RuleTests
         browser.Open("localonly")
         Assert.Contains("value=""0"" disabled=", browser.Html)
         browser.Post("SaveButton", "Password", "l0cal-Pass", "AuthenticationOption", "1")
-        Assert.Equal("l0cal-Pass", site.Scalar("SELECT Password FROM Users WHERE UserID = 'localonly'"))
-        Assert.Equal("1", site.Scalar("SELECT AuthenticationOption FROM Users WHERE UserID = 'localonly'"))
+        Assert.Equal("l0cal-Pass", site.UserColumn("localonly", "Password"))
+        Assert.Equal("1", site.UserColumn("localonly", "AuthenticationOption"))
     End Sub
 
     <Fact>
     Public Sub AnAdministratorWithoutTheRoleAndAnUnknownAccountAreSentToTheErrorPages()
         site.AddUser("TEST\role")
-        site.Execute("DELETE FROM SecurityAdministrators WHERE UserID = 'LOCAL\administrator'")
+        site.Execute("DELETE FROM SecurityAdministrators WHERE UserID = @p0", "LOCAL\administrator")
         browser.Open("TEST\role")
         Assert.Equal("/error/nonsecurityadmin.aspx", browser.Url.AbsolutePath)
 

@@ -45,21 +45,37 @@ Public Class Site
 
     ''' <summary>Puts back the rows that the schema starts with, so that each test starts from them.</summary>
     Public Sub Reset()
-        Execute("DELETE FROM SystemSettings; INSERT INTO SystemSettings (MailServer, SiteURL) VALUES ('localhost', 'http://localhost');" &
-                "UPDATE EmailTemplates SET Enabled = 'True'; DELETE FROM EmailQueue; DELETE FROM UserAccountPolicies;" &
-                "DELETE FROM SecurityAdministrators WHERE UserID = 'LOCAL\administrator';" &
-                "INSERT INTO SecurityAdministrators (UserID, Role) VALUES ('LOCAL\administrator', 'PS User Accounts')")
+        Execute("DELETE FROM SystemSettings; INSERT INTO SystemSettings (MailServer, SiteURL) VALUES (@p0, @p1);" &
+                "UPDATE EmailTemplates SET Enabled = @p2; DELETE FROM EmailQueue; DELETE FROM UserAccountPolicies;" &
+                "DELETE FROM SecurityAdministrators WHERE UserID = @p3; INSERT INTO SecurityAdministrators (UserID, Role) VALUES (@p3, @p4)",
+                "localhost", "http://localhost", "True", "LOCAL\administrator", "PS User Accounts")
     End Sub
 
     ''' <summary>Adds (or replaces) an account with the schema's defaults and a name and email address.</summary>
     Public Sub AddUser(userID As String)
-        Execute("INSERT OR REPLACE INTO Users (UserID, FirstName, Surname, EmailAddress) VALUES (@p0, 'Jane', 'Doe', 'jane@example.test')", userID)
+        Execute("INSERT OR REPLACE INTO Users (UserID, FirstName, Surname, EmailAddress) VALUES (@p0, @p1, @p2, @p3)", userID, "Jane", "Doe", "jane@example.test")
     End Sub
+
+    ''' <summary>Sets columns, named and valued in turn, of the account's row, or of the system settings where userID is Nothing.</summary>
+    Public Sub SetColumns(userID As String, ParamArray columnValues As Object())
+        Dim values As New List(Of Object) From {userID}
+        Dim assignments As New List(Of String)
+        For i = 0 To columnValues.Length - 1 Step 2
+            assignments.Add(columnValues(i).ToString() & " = @p" & values.Count)
+            values.Add(columnValues(i + 1))
+        Next
+        Execute("UPDATE " & If(userID Is Nothing, "SystemSettings", "Users") & " SET " & String.Join(", ", assignments) &
+                If(userID Is Nothing, "", " WHERE UserID = @p0"), values.ToArray())
+    End Sub
+
+    Public Function UserColumn(userID As String, column As String) As Object
+        Return Scalar("SELECT " & column & " FROM Users WHERE UserID = @p0", userID)
+    End Function
 
     Private Function Command(connection As SqliteConnection, sql As String, values As Object()) As SqliteCommand
         Dim result As New SqliteCommand(sql, connection)
         For i = 0 To values.Length - 1
-            result.Parameters.AddWithValue("@p" & i, values(i))
+            result.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
         Next
         Return result
     End Function
