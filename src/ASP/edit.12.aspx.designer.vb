@@ -2,19 +2,6 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-
-
-
-
-
-
-
-
-
-
-
-
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenerateMobilePinButton() As Global.Telerik.Web.UI.RadButton
         Dim ctrl As Global.Telerik.Web.UI.RadButton = New Global.Telerik.Web.UI.RadButton()

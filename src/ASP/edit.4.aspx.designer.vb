@@ -6,23 +6,6 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-
-
-
-
-
-
-
-
-
-
-
-
-
-
-
-
-
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel20() As Label
         Dim ctrl As New Label()

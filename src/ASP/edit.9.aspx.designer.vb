@@ -9,18 +9,6 @@ Namespace ASP
 Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
-
-
-
-
-
-
-
-
-
-
-
-
     <DebuggerNonUserCode()>
     Private Function __BuildControlTOTPTimeStep() As TextBox
         Dim ctrl As New TextBox()
