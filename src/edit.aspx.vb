@@ -280,9 +280,9 @@ Partial Class admin_users_edit
 
                 ' Authentication Options - custom settings
                 ScramblePadMinPinLength.Text = "(Minimum length is : " & Session("ScramblePadMinPinLength") & ")"
+                Session("User_ScramblePadPin") = dr("ScramblePadPin").ToString
                 If dr("ScramblePadPin").ToString <> "" Then
                     GeneratePinButton.Enabled = False
-                    Session("User_ScramblePadPin") = dr("ScramblePadPin").ToString
                     ScramblePadPin.Attributes.Add("value", MaskPassword(dr("ScramblePadPin").ToString))
                 Else
                     ClearPinButton.Enabled = False

@@ -27,8 +27,10 @@ Public Class RuleTests
 
     <Fact>
     Public Sub ScramblePadOptionNeedsAPinOfTheMinimumLengthExceptUnderFormsSignIn()
+        site.AddUser("TEST\pin")
+        site.SetColumns("TEST\pin", "ScramblePadPin", "4321")
+        browser.Open("TEST\pin")
         site.AddUser("TEST\short")
-        site.SetColumns("TEST\short", "ScramblePadPin", "12")
         browser.Open("TEST\short")
         browser.Post("SaveButton", "AuthenticationOption", "4")
         Assert.Contains("required length", browser.Messages())
