@@ -9,7 +9,14 @@ Imports Passwordstate
 Partial Class admin_users_edit
     Inherits System.Web.UI.Page
 
-    Public Shared NonADAccount As Boolean = False
+    Public Property NonADAccount As Boolean
+        Get
+            Return Session("NonADAccount") = True
+        End Get
+        Set(value As Boolean)
+            Session("NonADAccount") = value
+        End Set
+    End Property
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
@@ -310,7 +317,7 @@ Partial Class admin_users_edit
                         Case Is = "0"
                             barCodeText = String.Format("otpauth://totp/{0}?secret={1}&period={2}", utf8Name, Session("OTPSecretKey").ToString, dr("TOTPTimeStep").ToString)
                         Case Is = "1"
-                            barCodeText = String.Format("otpauth://hotp/{0}?secret={1}&period={2}", utf8Name, Session("OTPSecretKey").ToString, dr("TOTPTimeStep").ToString)
+                            barCodeText = String.Format("otpauth://hotp/{0}?secret={1}&counter={2}", utf8Name, Session("OTPSecretKey").ToString, dr("HOTPUserCounter").ToString)
                         Case Is = "2"
                             barCodeText = String.Format("otpauth://totp/{0}?secret={1}", utf8Name, Session("OTPSecretKey").ToString)
                     End Select
@@ -389,12 +396,14 @@ Partial Class admin_users_edit
                     AuthenticationOption.Items.FindItemByText("Separate Password").Visible = False
                     CType(AuthenticationOption.Items.FindItemByText("SAML2 Authentication"), ControlItem).Enabled = False
 
-                    Password.Attributes.Add("value", dr("Password").ToString)
+                    Session("User_Password") = dr("Password").ToString
+                    Password.Attributes.Add("value", MaskPassword(dr("Password").ToString))
                     Password.TextMode = TextBoxMode.Password
                     Password.Text = dr("Password")
                 Else
                     If NonADAccount = True Then
-                        Password.Attributes.Add("value", dr("Password").ToString)
+                        Session("User_Password") = dr("Password").ToString
+                        Password.Attributes.Add("value", MaskPassword(dr("Password").ToString))
                         Password.TextMode = TextBoxMode.Password
                         Password.Text = dr("Password")
                     End If
@@ -585,7 +594,7 @@ Partial Class admin_users_edit
             Case Is = "0"
                 barCodeText = String.Format("otpauth://totp/{0}?secret={1}&period={2}", utf8Name, OTPSecretKey.Text, TOTPTimeStep.Text)
             Case Is = "1"
-                barCodeText = String.Format("otpauth://hotp/{0}?secret={1}&period={2}", utf8Name, OTPSecretKey.Text, TOTPTimeStep.Text)
+                barCodeText = String.Format("otpauth://hotp/{0}?secret={1}&counter={2}", utf8Name, OTPSecretKey.Text, HOTPUserCounter.Text)
             Case Is = "2"
                 barCodeText = String.Format("otpauth://totp/{0}?secret={1}", utf8Name, OTPSecretKey.Text)
         End Select
@@ -662,7 +671,7 @@ Partial Class admin_users_edit
 
             ' Now update the database record
             If HttpContext.Current.Session("FormsBasedAuthentication") = True Or NonADAccount Then
-                Passwordstate.User.UpdateUserAccountForms(LCase(Session("ForUserID")), FirstName.Text, Surname.Text, EmailAddress.Text, Password.Text, LocaleComboBox.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, DefaultPasswordListTemplate.SelectedValue, EnableSearchStickiness.SelectedValue, AuthenticationOption.SelectedValue, Session("GoogleTFSecretKey"), MobileHomePage.SelectedValue, MobileMaxRecords.Text, SecurIDUserID.Text, SortPasswordListGrids.SelectedValue, SortHomeFolderGrids.SelectedValue, DefaultPasswordListTemplatePermissions.SelectedValue, TempPinCodeEmailAddress.Text, AuthAnvilUsername.Text, baseColor, backgroundcolor, Department.Text, Office.Text, DuoUsername.Text, SafeNetUserName.Text, ResetPasswordFirstLogon.SelectedValue, OTPType.SelectedValue, TOTPTimeStep.Text, TOTPClockDrift.Text, HOTPUserCounter.Text, HOTPOTPDigits.Text, OTPSecretKey.Text, RADIUSUserName.Text, Sites.SelectedValue)
+                Passwordstate.User.UpdateUserAccountForms(LCase(Session("ForUserID")), FirstName.Text, Surname.Text, EmailAddress.Text, If(Password.Text = MaskPassword(Session("User_Password")), Session("User_Password"), Password.Text), LocaleComboBox.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, DefaultPasswordListTemplate.SelectedValue, EnableSearchStickiness.SelectedValue, AuthenticationOption.SelectedValue, Session("GoogleTFSecretKey"), MobileHomePage.SelectedValue, MobileMaxRecords.Text, SecurIDUserID.Text, SortPasswordListGrids.SelectedValue, SortHomeFolderGrids.SelectedValue, DefaultPasswordListTemplatePermissions.SelectedValue, TempPinCodeEmailAddress.Text, AuthAnvilUsername.Text, baseColor, backgroundcolor, Department.Text, Office.Text, DuoUsername.Text, SafeNetUserName.Text, ResetPasswordFirstLogon.SelectedValue, OTPType.SelectedValue, TOTPTimeStep.Text, TOTPClockDrift.Text, HOTPUserCounter.Text, HOTPOTPDigits.Text, OTPSecretKey.Text, RADIUSUserName.Text, Sites.SelectedValue)
             Else
                 Passwordstate.User.UpdateUserAccount(LCase(Session("ForUserID")), FirstName.Text, Surname.Text, EmailAddress.Text, LocaleComboBox.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, DefaultPasswordListTemplate.SelectedValue, EnableSearchStickiness.SelectedValue, AuthenticationOption.SelectedValue, Session("User_SeparatePassword"), Session("GoogleTFSecretKey"), MobileHomePage.SelectedValue, MobileMaxRecords.Text, SecurIDUserID.Text, SortPasswordListGrids.SelectedValue, SortHomeFolderGrids.SelectedValue, DefaultPasswordListTemplatePermissions.SelectedValue, TempPinCodeEmailAddress.Text, AuthAnvilUsername.Text, baseColor, backgroundcolor, Department.Text, Office.Text, DuoUsername.Text, SafeNetUserName.Text, OTPType.SelectedValue, TOTPTimeStep.Text, TOTPClockDrift.Text, HOTPUserCounter.Text, HOTPOTPDigits.Text, OTPSecretKey.Text, RADIUSUserName.Text, Sites.SelectedValue)
             End If

@@ -105,11 +105,21 @@ Public Class RuleTests
     <Fact>
     Public Sub AccountOutsideTheDirectorySavesItsPasswordAndHasNoDirectoryOptions()
         site.AddUser("localonly")
+        site.SetColumns("localonly", "Password", "0ld-Pass")
         browser.Open("localonly")
         Assert.Contains("value=""0"" disabled=", browser.Html)
+        Assert.DoesNotContain("0ld-Pass", browser.Html)
+        site.AddUser("TEST\other")
+        Dim other As New Browser(site)
+        other.Open("TEST\other")
         browser.Post("SaveButton", "Password", "l0cal-Pass", "AuthenticationOption", "1")
         Assert.Equal("l0cal-Pass", site.UserColumn("localonly", "Password"))
         Assert.Equal("1", site.UserColumn("localonly", "AuthenticationOption"))
+
+        browser.Open("localonly")
+        browser.Post("SaveButton", "Office", "York")
+        Assert.Equal("l0cal-Pass", site.UserColumn("localonly", "Password"))
+        Assert.Equal("York", site.UserColumn("localonly", "Office"))
     End Sub
 
     <Fact>
