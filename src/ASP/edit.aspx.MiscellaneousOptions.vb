@@ -3,7 +3,7 @@ Partial Public Class admin_users_edit_aspx
     Inherits Global.admin_users_edit
 
     '''<summary>
-    '''__BuildControlAccountDetailsPage構築メソッド。
+    '''__BuildControlAccountDetailsPage control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlAccountDetailsPage() As Global.Telerik.Web.UI.RadPageView
@@ -325,7 +325,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control148構築メソッド。
+    '''__BuildControl__control148 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control148() As System.Web.UI.LiteralControl
@@ -343,7 +343,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control149構築メソッド。
+    '''__BuildControl__control149 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control149() As System.Web.UI.LiteralControl
@@ -364,7 +364,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlPasswordVisibilityAlert構築メソッド。
+    '''__BuildControlPasswordVisibilityAlert control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlPasswordVisibilityAlert() As Global.System.Web.UI.WebControls.Image
@@ -401,7 +401,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control150構築メソッド。
+    '''__BuildControl__control150 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control150() As System.Web.UI.LiteralControl
@@ -416,7 +416,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control152構築メソッド。
+    '''__BuildControl__control152 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control152() As System.Web.UI.WebControls.ListItem
@@ -441,7 +441,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control153構築メソッド。
+    '''__BuildControl__control153 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control153() As System.Web.UI.WebControls.ListItem
@@ -459,7 +459,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control151構築メソッド。
+    '''__BuildControl__control151 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control151(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
@@ -481,7 +481,7 @@ Partial Public Class admin_users_edit_aspx
     End Sub
 
     '''<summary>
-    '''__BuildControlPasswordVisibilityRadio構築メソッド。
+    '''__BuildControlPasswordVisibilityRadio control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlPasswordVisibilityRadio() As Global.System.Web.UI.WebControls.RadioButtonList
@@ -511,7 +511,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control154構築メソッド。
+    '''__BuildControl__control154 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control154() As System.Web.UI.LiteralControl
@@ -528,7 +528,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlLabel11構築メソッド。
+    '''__BuildControlLabel11 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel11() As Global.System.Web.UI.WebControls.Label
@@ -552,7 +552,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control155構築メソッド。
+    '''__BuildControl__control155 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control155() As System.Web.UI.LiteralControl
@@ -568,7 +568,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlAutoGeneratePasswordAlert構築メソッド。
+    '''__BuildControlAutoGeneratePasswordAlert control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlAutoGeneratePasswordAlert() As Global.System.Web.UI.WebControls.Image
@@ -596,7 +596,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control156構築メソッド。
+    '''__BuildControl__control156 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control156() As System.Web.UI.LiteralControl
@@ -610,7 +610,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control158構築メソッド。
+    '''__BuildControl__control158 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control158() As System.Web.UI.WebControls.ListItem
@@ -628,7 +628,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control159構築メソッド。
+    '''__BuildControl__control159 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control159() As System.Web.UI.WebControls.ListItem
@@ -646,7 +646,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control157構築メソッド。
+    '''__BuildControl__control157 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control157(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
@@ -669,7 +669,7 @@ Partial Public Class admin_users_edit_aspx
     End Sub
 
     '''<summary>
-    '''__BuildControlAutoGeneratePasswordsRadio構築メソッド。
+    '''__BuildControlAutoGeneratePasswordsRadio control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlAutoGeneratePasswordsRadio() As Global.System.Web.UI.WebControls.RadioButtonList
@@ -694,7 +694,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control160構築メソッド。
+    '''__BuildControl__control160 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control160() As System.Web.UI.LiteralControl
@@ -709,7 +709,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlLabel14構築メソッド。
+    '''__BuildControlLabel14 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel14() As Global.System.Web.UI.WebControls.Label
@@ -731,7 +731,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control161構築メソッド。
+    '''__BuildControl__control161 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control161() As System.Web.UI.LiteralControl
@@ -745,7 +745,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlEnableSearchStickinessAlert構築メソッド。
+    '''__BuildControlEnableSearchStickinessAlert control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlEnableSearchStickinessAlert() As Global.System.Web.UI.WebControls.Image
@@ -773,7 +773,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control162構築メソッド。
+    '''__BuildControl__control162 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control162() As System.Web.UI.LiteralControl
@@ -787,7 +787,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control164構築メソッド。
+    '''__BuildControl__control164 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control164() As System.Web.UI.WebControls.ListItem
@@ -805,7 +805,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control165構築メソッド。
+    '''__BuildControl__control165 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control165() As System.Web.UI.WebControls.ListItem
@@ -823,7 +823,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control163構築メソッド。
+    '''__BuildControl__control163 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control163(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
@@ -845,7 +845,7 @@ Partial Public Class admin_users_edit_aspx
     End Sub
 
     '''<summary>
-    '''__BuildControlEnableSearchStickiness構築メソッド。
+    '''__BuildControlEnableSearchStickiness control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlEnableSearchStickiness() As Global.System.Web.UI.WebControls.RadioButtonList
@@ -870,7 +870,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control166構築メソッド。
+    '''__BuildControl__control166 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control166() As System.Web.UI.LiteralControl
@@ -885,7 +885,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlLabel12構築メソッド。
+    '''__BuildControlLabel12 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel12() As Global.System.Web.UI.WebControls.Label
@@ -907,7 +907,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control167構築メソッド。
+    '''__BuildControl__control167 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control167() As System.Web.UI.LiteralControl
@@ -921,7 +921,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlShowActionsToolbarAlert構築メソッド。
+    '''__BuildControlShowActionsToolbarAlert control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlShowActionsToolbarAlert() As Global.System.Web.UI.WebControls.Image
@@ -949,7 +949,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control168構築メソッド。
+    '''__BuildControl__control168 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control168() As System.Web.UI.LiteralControl
@@ -963,7 +963,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control170構築メソッド。
+    '''__BuildControl__control170 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control170() As System.Web.UI.WebControls.ListItem
@@ -987,7 +987,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control171構築メソッド。
+    '''__BuildControl__control171 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control171() As System.Web.UI.WebControls.ListItem
@@ -1005,7 +1005,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control172構築メソッド。
+    '''__BuildControl__control172 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control172() As System.Web.UI.WebControls.ListItem
@@ -1023,7 +1023,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control169構築メソッド。
+    '''__BuildControl__control169 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control169(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
@@ -1051,7 +1051,7 @@ Partial Public Class admin_users_edit_aspx
     End Sub
 
     '''<summary>
-    '''__BuildControlShowActionsToolbar構築メソッド。
+    '''__BuildControlShowActionsToolbar control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlShowActionsToolbar() As Global.System.Web.UI.WebControls.RadioButtonList
@@ -1076,7 +1076,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control173構築メソッド。
+    '''__BuildControl__control173 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control173() As System.Web.UI.LiteralControl
@@ -1093,7 +1093,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlLabel9構築メソッド。
+    '''__BuildControlLabel9 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel9() As Global.System.Web.UI.WebControls.Label
@@ -1115,7 +1115,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control174構築メソッド。
+    '''__BuildControl__control174 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control174() As System.Web.UI.LiteralControl
@@ -1129,7 +1129,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControlSortPasswordListGridsAlert構築メソッド。
+    '''__BuildControlSortPasswordListGridsAlert control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlSortPasswordListGridsAlert() As Global.System.Web.UI.WebControls.Image
@@ -1159,7 +1159,7 @@ Partial Public Class admin_users_edit_aspx
     End Function
 
     '''<summary>
-    '''__BuildControl__control175構築メソッド。
+    '''__BuildControl__control175 control.
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control175() As System.Web.UI.LiteralControl
