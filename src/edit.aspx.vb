@@ -56,29 +56,29 @@ Partial Class admin_users_edit
 
             ' Some functionality must be hidden if using non-AD account
             If NonADAccount Or Session("ADAnonymousEnabled") = True Then
-                CType(AuthenticationOption.Items.FindItemByText("Use the System Wide Authentication Settings"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Passthrough AD Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("Google Authenticator"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("RSA SecurID Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("ScramblePad Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("Email Temporary Pin Code"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("AuthAnvil Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("Duo Push Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("SafeNet Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("One-Time Password"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("RADIUS Authentication"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and Google Authenticator"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and RSA SecurID Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and ScramblePad Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and Email Temporary Pin Code"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and AuthAnvil Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and Duo Push Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and SafeNet Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and One-Time Password"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Manual AD and RADIUS Authentication"), ControlItem).Enabled = True
-                CType(AuthenticationOption.Items.FindItemByText("Separate Password"), ControlItem).Enabled = False
-                CType(AuthenticationOption.Items.FindItemByText("SAML2 Authentication"), ControlItem).Enabled = False
+                AuthenticationOption.Items.FindItemByText("Use the System Wide Authentication Settings").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Passthrough AD Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("Google Authenticator").Enabled = False
+                AuthenticationOption.Items.FindItemByText("RSA SecurID Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("ScramblePad Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("Email Temporary Pin Code").Enabled = False
+                AuthenticationOption.Items.FindItemByText("AuthAnvil Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("Duo Push Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("SafeNet Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("One-Time Password").Enabled = False
+                AuthenticationOption.Items.FindItemByText("RADIUS Authentication").Enabled = False
+                AuthenticationOption.Items.FindItemByText("Manual AD Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and Google Authenticator").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and RSA SecurID Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and ScramblePad Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and Email Temporary Pin Code").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and AuthAnvil Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and Duo Push Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and SafeNet Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and One-Time Password").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Manual AD and RADIUS Authentication").Enabled = True
+                AuthenticationOption.Items.FindItemByText("Separate Password").Enabled = False
+                AuthenticationOption.Items.FindItemByText("SAML2 Authentication").Enabled = False
             End If
 
             If HttpContext.Current.Session("MailServer") = "" Then
@@ -174,11 +174,10 @@ Partial Class admin_users_edit
 
     Public Sub PopulateFields()
 
-        Dim dt As New DataTable
-        dt = Passwordstate.User.QueryUser(New String() {LCase(Session("ForUserID"))})
+        Dim dt As DataTable = Passwordstate.User.QueryUser(New String() {LCase(Session("ForUserID"))})
 
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodInfo.GetCurrentMethod.Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             Authenticate.QueryUsersPasswordsKeys(Session("ForUserID"))
@@ -240,20 +239,12 @@ Partial Class admin_users_edit
                     DefaultPasswordListTemplatePermissions.SelectedValue = dr("DefaultPasswordListTemplatePermissions")
                 End If
 
-                Dim strFormatDate As String = ""
-
                 If Session("UserCultureInfo").ToString <> "" Then
                     Dim dtfi As System.Globalization.DateTimeFormatInfo = New CultureInfo(Session("UserCultureInfo").ToString, False).DateTimeFormat
-                    Dim strTempDate2 As String = String.Format("{0:" + dtfi.ShortDatePattern + " " + dtfi.ShortTimePattern + "}", CType(dr("DateCreated"), DateTime))
-
-                    strFormatDate = strTempDate2
-                    CreatedLabel.Text = strFormatDate
+                    CreatedLabel.Text = String.Format("{0:" + dtfi.ShortDatePattern + " " + dtfi.ShortTimePattern + "}", CType(dr("DateCreated"), DateTime))
                 Else
                     Dim dtfi As System.Globalization.DateTimeFormatInfo = New CultureInfo(Session("CultureInfo").ToString, False).DateTimeFormat
-                    Dim strTempDate2 As String = String.Format("{0:" + dtfi.ShortDatePattern + " " + dtfi.ShortTimePattern + "}", CType(dr("DateCreated"), DateTime))
-
-                    strFormatDate = strTempDate2
-                    CreatedLabel.Text = strFormatDate
+                    CreatedLabel.Text = String.Format("{0:" + dtfi.ShortDatePattern + " " + dtfi.ShortTimePattern + "}", CType(dr("DateCreated"), DateTime))
                 End If
 
                 If dr("CultureInfo").ToString <> "" Then
@@ -394,7 +385,7 @@ Partial Class admin_users_edit
                     AuthenticationOption.Items.FindItemByText("Manual AD and One-Time Password").Visible = False
                     AuthenticationOption.Items.FindItemByText("Manual AD and RADIUS Authentication").Visible = False
                     AuthenticationOption.Items.FindItemByText("Separate Password").Visible = False
-                    CType(AuthenticationOption.Items.FindItemByText("SAML2 Authentication"), ControlItem).Enabled = False
+                    AuthenticationOption.Items.FindItemByText("SAML2 Authentication").Enabled = False
 
                     Session("User_Password") = dr("Password").ToString
                     Password.Attributes.Add("value", MaskPassword(dr("Password").ToString))
@@ -419,7 +410,6 @@ Partial Class admin_users_edit
             RadBarcode1.Visible = False
         Else
             ' Google Auth Stuff
-            Dim gat As New TwoFactor.GoogleTOTP()
             HiddenGoogleSecretKey.Text = TwoFactor.Transcoder.Base32Encode(Session("GoogleTFSecretKey"))
 
             Dim utf8Name As String = "Passwordstate-" & Session("ForUserID")
@@ -438,10 +428,9 @@ Partial Class admin_users_edit
         End If
 
         ' Now dealing with any warning settings
-        Dim dtWarningAlert As New DataTable
         Dim alertCounter As Boolean = False
 
-        dtWarningAlert = Authenticate.QueryUserAccountPolicySettings(Session("ForUserID"))
+        Dim dtWarningAlert As DataTable = Authenticate.QueryUserAccountPolicySettings(Session("ForUserID"))
 
         For Each dr As DataRow In dtWarningAlert.Rows
 
@@ -620,10 +609,7 @@ Partial Class admin_users_edit
     End Function
 
     Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        Dim showAdMessage As Boolean = True
-
         If Not OTPSecretKey.Text = "" And Common.IsHex(OTPSecretKey.Text) Then
-            showAdMessage = False
             RadAjaxManager1.Alert("The One-Time Password Secret Key appears to be specified in hexidecimal notation, whereas it must be specified as a Base32 string. Please check this on the 'Authentication Options' tab before proceeding.")
         Else
             SaveUserDetails()
@@ -643,7 +629,7 @@ Partial Class admin_users_edit
         Authenticate.UpdateScramblePadPin(Session("User_ScramblePadPin"), LCase(Session("ForUserID")))
 
         Dim sbMessage As String = "displayPopupMessage('ScramblePad Pin Number Generated and Saved.');"
-        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
     End Sub
     Protected Sub GenerateSeparatePasswordButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles GenerateSeparatePasswordButton.Click
         Dim passGen As String = ""
@@ -654,7 +640,7 @@ Partial Class admin_users_edit
         Authenticate.UpdateSeparatePassword(Session("User_SeparatePassword"), LCase(Session("ForUserID")), AuthenticationOption.SelectedValue)
 
         Dim sbMessage As String = "displayPopupMessage('Password Generated and Saved.');"
-        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
     End Sub
 
     Public Sub SaveUserDetails()
@@ -748,10 +734,10 @@ Partial Class admin_users_edit
             Email.QueueEmail("Authentication Credentials", UserID.Text, EmailAddress.Text, FirstName.Text, "", "", "", "", "", Body, "", "")
 
             Dim sbMessage As String = "displayPopupMessage('Email Successfully Sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         Else
             Dim sbMessage As String = "displayPopupMessage('Email Template is disabled - email cannot be sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         End If
     End Sub
     Protected Sub EmailSeparatePasswordButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles EmailSeparatePasswordButton.Click
@@ -765,10 +751,10 @@ Partial Class admin_users_edit
             Email.QueueEmail("Authentication Credentials", UserID.Text, EmailAddress.Text, FirstName.Text, "", "", "", "", "", body, "", "")
 
             Dim sbMessage As String = "displayPopupMessage('Email Successfully Sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         Else
             Dim sbMessage As String = "displayPopupMessage('Email Template is disabled - email cannot be sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         End If
     End Sub
 
@@ -809,7 +795,7 @@ Partial Class admin_users_edit
 
         Dim gat As New TwoFactor.GoogleTOTP()
         Session("GoogleTFSecretKey") = gat.GenerateEncryptedGoogleTFSecretKey()
-        HiddenGoogleSecretKey.Text = TwoFactor.Transcoder.Base32Encode(CType(Session("GoogleTFSecretKey"), Byte()))
+        HiddenGoogleSecretKey.Text = TwoFactor.Transcoder.Base32Encode(Session("GoogleTFSecretKey"))
 
         Dim utf8Name As String = "Passwordstate-" & Session("ForUserID")
         utf8Name = utf8Name.Replace("\", "-")
@@ -861,10 +847,10 @@ Partial Class admin_users_edit
             Email.QueueEmail("Authentication Credentials", UserID.Text, EmailAddress.Text, FirstName.Text, "", "", "", "", "", body, "", "")
 
             Dim sbMessage As String = "displayPopupMessage('Email Successfully Sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         Else
             Dim sbMessage As String = "displayPopupMessage('Email Template is disabled - email cannot be sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         End If
     End Sub
 
@@ -882,7 +868,7 @@ Partial Class admin_users_edit
         GeneratePinButton.Enabled = True
 
         Dim sbMessage As String = "displayPopupMessage('ScramblePad Pin Number Cleared.');"
-        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
 
     End Sub
 
@@ -900,7 +886,7 @@ Partial Class admin_users_edit
         Authenticate.UpdateMobilePin(Session("User_MobileAccessPin"), LCase(Session("ForUserID")))
 
         Dim sbMessage As String = "displayPopupMessage('Mobile Pin Number Generated and Saved.');"
-        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
     End Sub
 
     Protected Sub ClearMobilePinButton_Click(sender As Object, e As EventArgs) Handles ClearMobilePinButton.Click
@@ -916,7 +902,7 @@ Partial Class admin_users_edit
         GenerateMobilePinButton.Enabled = True
 
         Dim sbMessage As String = "displayPopupMessage('Mobile Pin Number Cleared.');"
-        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
     End Sub
 
     Protected Sub EmailMobilePinButton_Click(sender As Object, e As EventArgs) Handles EmailMobilePinButton.Click
@@ -930,10 +916,10 @@ Partial Class admin_users_edit
             Email.QueueEmail("Authentication Credentials", UserID.Text, EmailAddress.Text, FirstName.Text, "", "", "", "", "", body, "", "")
 
             Dim sbMessage As String = "displayPopupMessage('Email Successfully Sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         Else
             Dim sbMessage As String = "displayPopupMessage('Email Template is disabled - email cannot be sent.');"
-            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Page.GetType(), "ShowMessage", sbMessage, True)
         End If
     End Sub
 
