@@ -428,7 +428,7 @@ Partial Class admin_users_edit
         End If
 
         ' Now dealing with any warning settings
-        Dim alertCounter As Boolean = False
+        Dim policyAlertShown As Boolean = False
 
         Dim dtWarningAlert As DataTable = Authenticate.QueryUserAccountPolicySettings(Session("ForUserID"))
 
@@ -438,40 +438,40 @@ Partial Class admin_users_edit
                 PasswordVisibilityRadio.SelectedValue = dr("PasswordVisibility")
                 PasswordVisibilityRadio.Enabled = False
                 PasswordVisibilityAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("AutoGeneratePasswords").ToString <> "" Then
                 AutoGeneratePasswordsRadio.SelectedValue = dr("AutoGeneratePasswords")
                 AutoGeneratePasswordsRadio.Enabled = False
                 AutoGeneratePasswordAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("EnableSearchStickiness").ToString <> "" Then
                 EnableSearchStickiness.SelectedValue = dr("EnableSearchStickiness")
                 EnableSearchStickiness.Enabled = False
                 EnableSearchStickinessAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("ShowActionsToolbar").ToString <> "" Then
                 ShowActionsToolbar.SelectedValue = dr("ShowActionsToolbar")
                 ShowActionsToolbar.Enabled = False
                 ShowActionsToolbarAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("CultureInfo").ToString <> "" Then
                 LocaleComboBox.SelectedValue = dr("CultureInfo")
                 LocaleComboBox.Enabled = False
                 LocaleAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("AuthenticationOption").ToString <> "" Then
                 AuthenticationOption.SelectedValue = dr("AuthenticationOption")
                 AuthenticationOption.Enabled = False
                 AuthenticationOptionAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("BaseColor").ToString <> "" Then
@@ -479,48 +479,48 @@ Partial Class admin_users_edit
                 BasePalettePreview.Enabled = False
                 BaseColorPalette.Enabled = False
                 ColorThemeAlert1.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("BackgroundColor").ToString <> "" Then
                 BackgroundPalettePreview.SelectedColor = System.Drawing.ColorTranslator.FromHtml(dr("BackgroundColor").ToString)
                 BackgroundPalettePreview.Enabled = False
                 BackgroundColorPalette.Enabled = False
                 ColorThemeAlert2.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("SortPasswordListGrids").ToString <> "" Then
                 SortPasswordListGrids.Enabled = False
                 SortPasswordListGridsAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("SortHomeFolderGrids").ToString <> "" Then
                 SortHomeFolderGrids.Enabled = False
                 SortHomeFolderGridsAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("MobileHomePage").ToString <> "" Then
                 MobileHomePage.SelectedValue = dr("MobileHomePage").ToString
                 MobileHomePage.Enabled = False
                 MobileHomePageAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
             If dr("MobileMaxRecords").ToString <> "" Then
                 MobileMaxRecords.Text = dr("MobileMaxRecords").ToString
                 MobileMaxRecords.Enabled = False
                 MobileMaxRecordsAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
             End If
 
             If dr("DefaultPasswordListTemplate").ToString <> "" Then
                 DefaultPasswordListTemplateAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
                 DefaultPasswordListTemplate.SelectedValue = dr("DefaultPasswordListTemplate").ToString
                 DefaultPasswordListTemplate.Enabled = False
             End If
             If dr("DefaultPasswordListTemplatePermissions").ToString <> "" Then
                 DefaultPasswordListTemplatePermissionsAlert.Visible = True
-                alertCounter = True
+                policyAlertShown = True
                 DefaultPasswordListTemplatePermissions.SelectedValue = dr("DefaultPasswordListTemplatePermissions").ToString
                 DefaultPasswordListTemplatePermissions.Enabled = False
             End If
@@ -540,7 +540,7 @@ Partial Class admin_users_edit
             EmailMobilePinButton.ToolTip = "Disabled by your Passwordstate Security Administrator(s)"
         End If
 
-        If alertCounter Then
+        If policyAlertShown Then
             UserAccountPolicyLabel.Visible = True
         End If
 
