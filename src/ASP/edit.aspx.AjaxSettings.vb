@@ -9,42 +9,34 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control49() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ScramblePadPin"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control50() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "SeparatePassword"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control51() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "EmailScramblePadPinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control52() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearPinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -63,52 +55,42 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control46() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "ClearPinButton"
         __BuildControl__control47(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control55() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control56() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "MobileAccessPin"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control57() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "EmailMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control58() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -125,52 +107,42 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control53() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "GenerateMobilePinButton"
         __BuildControl__control54(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control61() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control62() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "MobileAccessPin"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control63() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "EmailMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control64() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -187,52 +159,42 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control59() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "EmailMobilePinButton"
         __BuildControl__control60(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control67() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "MobileAccessPin"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control69() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "EmailMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control70() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearMobilePinButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -249,62 +211,50 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control65() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "ClearMobilePinButton"
         __BuildControl__control66(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control73() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ShowOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control74() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control75() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control76() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPSecretKey"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control77() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPBarcode"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -323,62 +273,50 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control71() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "ShowOTPSecretButton"
         __BuildControl__control72(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control80() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ShowOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control81() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control82() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control83() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPSecretKey"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control84() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPBarcode"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -397,62 +335,50 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control78() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "GenerateOTPSecretButton"
         __BuildControl__control79(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control87() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ShowOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control88() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "ClearOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control89() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "GenerateOTPSecretButton"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control90() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPSecretKey"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control91() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPBarcode"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -471,62 +397,50 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control85() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "ClearOTPSecretButton"
         __BuildControl__control86(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control94() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "OTPType"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control95() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "TOTPTimeStep"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control96() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "TOTPClockDrift"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control97() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "HOTPUserCounter"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control98() As AjaxUpdatedControl
-        Dim result As AjaxUpdatedControl
         Dim ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
         ctrl.ControlID = "HOTPOTPDigits"
         ctrl.UpdatePanelRenderMode = System.Web.UI.UpdatePanelRenderMode.Inline
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -545,12 +459,10 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control92() As AjaxSetting
-        Dim result As AjaxSetting
         Dim setting As AjaxSetting = New AjaxSetting()
         setting.AjaxControlID = "OTPType"
         __BuildControl__control93(setting.UpdatedControls)
-        result = setting
-        Return result
+        Return setting
     End Function
 
     <DebuggerNonUserCode()>
@@ -588,7 +500,6 @@ Partial Public Class admin_users_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadAjaxManager1() As RadAjaxManager
-        Dim result As RadAjaxManager
         Dim manager As RadAjaxManager = New RadAjaxManager()
         RadAjaxManager1 = manager
         manager.ApplyStyleSheetSkin(Me)
@@ -603,13 +514,11 @@ Partial Public Class admin_users_edit_aspx
         traceData(3) = 9256
         traceData(4) = False
         target.__PageInspector_SetTraceData(traceData)
-        result = manager
-        Return result
+        Return manager
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control99() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "    <div id=""outerPageContainer"" class=""outerPageContainer"">" & vbCrLf & "        ")
         Dim target As admin_users_edit_aspx = Me
         Dim traceData(4) As Object
@@ -619,13 +528,11 @@ Partial Public Class admin_users_edit_aspx
         traceData(3) = 74
         traceData(4) = True
         target.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control100() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        <div id=""innerPageContainer"" class=""innerPageContainer"" style=""overflow: visible;"">" & vbCrLf & "            <div id=""paddingContainer"" class=""paddingContainer"">" & vbCrLf & "         <div class=""title"">")
         Dim target As admin_users_edit_aspx = Me
         Dim traceData(4) As Object
@@ -635,8 +542,7 @@ Partial Public Class admin_users_edit_aspx
         traceData(3) = 189
         traceData(4) = True
         target.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 End Class
 End Namespace
