@@ -588,7 +588,7 @@ Partial Public Class admin_users_edit_aspx
 
         __ctrl.ID = "RadBarcode1"
 
-        __ctrl.Type = CType(23, Global.Telerik.Web.UI.BarcodeType)
+        __ctrl.Type = Global.Telerik.Web.UI.BarcodeType.QRCode
 
         __ctrl.Width = CType(220, System.Web.UI.WebControls.Unit)
 
